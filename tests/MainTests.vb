@@ -45,6 +45,7 @@ Public Class MainTests
     Public Sub ChangeWithNothingSelectedAsksForAnIcon()
         Show()
         Dim Texts As New List(Of Object)
+        ' Mono's message box is a form that keeps its text in a field of its own.
         WhenDialog(Sub(Dialog)
                        For Each Field In Dialog.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                            Texts.Add(Field.GetValue(Dialog))
@@ -79,6 +80,7 @@ Public Class MainTests
     <Fact>
     Public Sub RestorePutsTheBackupsBack()
         Show()
+        ' Each system DLL changed, as a change script's copy leaves it.
         For Each DLL In DLLs
             File.AppendAllText(WD & DLL, "changed")
         Next
@@ -139,7 +141,12 @@ Public Class MainTests
     End Function
 
     Private Function GroupColor(DLL As String, ID As String) As Integer
-        Return IconColor(Extract(DLL, ID))
+        Dim Ico = Extract(DLL, ID)
+        Try
+            Return IconColor(Ico)
+        Finally
+            File.Delete(Ico)
+        End Try
     End Function
 
     ' The placeholder icons are of one colour each: the colour at the middle tells them apart.
