@@ -80,12 +80,15 @@ Public Class MainTests
     <Fact>
     Public Sub RestorePutsTheBackupsBack()
         Show()
-        ' Each system DLL changed, as a change script's copy leaves it.
+        ' Each system DLL and its working copy changed, as a change script leaves them.
         For Each DLL In DLLs
             File.AppendAllText(WD & DLL, "changed")
+            File.AppendAllText(PD & DLL, "changed")
         Next
         Form.bRestoreOriginalIcons.PerformClick()
         Assert.True(Until(Function() DLLs.All(Function(DLL) File.ReadAllBytes(WD & DLL).SequenceEqual(File.ReadAllBytes(WD & DLL & ".bak")))), "the system DLLs were not restored")
+        ' A later change starts from the working copy, so it must not bring the old changes back.
+        Assert.True(Until(Function() DLLs.All(Function(DLL) File.ReadAllBytes(PD & DLL).SequenceEqual(File.ReadAllBytes(WD & DLL & ".bak")))), "the working copies were not restored")
     End Sub
 
     <Fact>

@@ -80,7 +80,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Looks up a localized string similar to the batch script that puts the backed-up system DLLs back.
+        '''  Looks up a localized string similar to the batch script that puts the backed-up system DLLs back, and over the working copies.
         '''</summary>
         Friend ReadOnly Property restore() As String
             Get
