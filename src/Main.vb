@@ -11,13 +11,13 @@ Public Class Main
                                           ByVal IconID As Integer) As IntPtr
     Declare Auto Function DestroyIcon Lib "user32" (ByVal IconHandle As IntPtr) As Boolean
 
-    Dim WD As String = Environment.SystemDirectory & "\", PD As String = WD & "W7TIC\", S As String = "SndVolSSO.dll", N As String = "pnidui.dll", AC As String = ("ActionCenter.dll")
+    Dim WD As String = Environment.SystemDirectory & "\", PD As String = WD & "W7TIC\", S As String = "SndVolSSO.dll", N As String = "pnidui.dll", AC As String = "ActionCenter.dll"
 
     Public Function GetIcon(ByVal IconID As Integer, ByVal File As String) As System.Drawing.Bitmap
         ' A negative index makes ExtractIcon look the icon up by resource ID rather than by
         ' position, so each item's tooltip holds a resource ID.
         ' The bitmap is a copy, so the Icon and the handle that ExtractIcon made are freed here.
-        Dim H As IntPtr = ExtractIcon(IntPtr.Zero, File, 0 - IconID)
+        Dim H As IntPtr = ExtractIcon(IntPtr.Zero, File, -IconID)
         Using I As Icon = Icon.FromHandle(H)
             GetIcon = I.ToBitmap
         End Using
