@@ -1,8 +1,4 @@
-Imports System.Runtime.InteropServices
 Imports System.Drawing
-Imports System.IO
-Imports Microsoft.VisualBasic
-Imports System
 
 Public Class Main
 
